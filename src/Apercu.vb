@@ -108,7 +108,7 @@ Public Class Apercu
         e.Graphics.DrawRectangle(Pens.Black, Logement)
         ' Three values joined with vbCrLf, one per line, inside the 50-high box.
         e.Graphics.DrawString("Logement :" & Fen_Resultat.TextBoxRcIndemLogServ.Text & vbCrLf &
-                              "Transport  :" & Fen_Resultat.TextBoxRCExoIndemTransport.Text & vbCrLf &
+                              "Transport  :" & Fen_Resultat.TextBoxRcIndemTransServ.Text & vbCrLf &
                               "Fonction   :" & Fen_Resultat.TextBoxRcIndemFoncServ.Text, font2, Brushes.Black, Logement)
         e.Graphics.DrawRectangle(Pens.Black, Exologement)
         e.Graphics.DrawString("Exonération Logement :" & Fen_Resultat.TextBoxRCExoIndemLogement.Text & vbCrLf &
