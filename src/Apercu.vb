@@ -182,6 +182,9 @@ Public Class Apercu
         verif = (resultat = DialogResult.OK)
 
 
+        ' Under Mono the preview control leaves its own controller on the document: print through
+        ' the printer's.
+        PrintDocumentFichier.PrintController = New Printing.StandardPrintController()
         ' Anything other than OK, such as Cancel or closing the dialog, prints nothing. Print
         ' raises PrintPage again, so the printed page is redrawn from the forms' current values.
         If verif Then PrintDocumentFichier.Print()
