@@ -79,6 +79,7 @@ Public Class Fen_Saisie
         Else
             LabelFraisReelsExposes.Hide()
             TextBoxFraisReelsExposes.Hide()
+            TextBoxFraisReelsExposes.Text = 0
         End If
     End Sub
 
@@ -91,6 +92,7 @@ Public Class Fen_Saisie
         Else
             LabelDomesticites.Hide()
             TextBoxDomesticites.Hide()
+            TextBoxDomesticites.Text = 0
         End If
     End Sub
     ''' <summary>
@@ -182,7 +184,6 @@ Public Class Fen_Saisie
         ValeurVoTransport = TextBoxVoTransport.Text * 0.004166666666666667
         ' The entered amount is scaled by 1.19. For example, 10000 gives 11900.
         ValeurDomesticite = TextBoxDomesticites.Text * 1.19
-        ' Unchecking a box only hides it. The last value typed there still counts in this sum.
         ValeurSommeDesAvantagesEnNature = ValeurFraisReelsExposes + ValeurVoLogement + ValeurVoTransport + ValeurDomesticite
 
         ValeurIndemFonction = TextBoxIndemniteFonction.Text
