@@ -254,7 +254,7 @@ Public Class Fen_Saisie
         ' Bracket edges sit 100 apart, which works only because the base is a multiple of 100.
         ' Each added constant is the tax due at the bracket's lower edge. For example, 20000 ×
         ' 0.121 = 2420, and 2420 + 30000 × 0.139 = 6590.
-        If (SalaireImposable > tran0 And SalaireImposable <= tran30000) Then
+        If (SalaireImposable >= tran0 And SalaireImposable <= tran30000) Then
             IutsBrut = 0
         ElseIf (SalaireImposable >= tran30100 And SalaireImposable <= tran50000) Then
             IutsBrut = CInt((SalaireImposable - tran30000) * 0.121)
@@ -294,6 +294,7 @@ Public Class Fen_Saisie
 
         ' Every public field above is assigned before the results window is shown.
         Fen_Resultat.Show()
+        Me.Cursor = Cursors.Default
 
     End Sub
 
