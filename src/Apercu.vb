@@ -166,6 +166,11 @@ Public Class Apercu
         ' The timestamp is read at each render, so the preview and the printed page can show
         ' different times. The white outline does not show on white paper.
         e.Graphics.DrawString("Généré avec le logiciel Iuts le  " & My.Computer.Clock.LocalTime & " CopyRight Jean Dupont Contact : 00 00 00 00/00 00 00 00", font, Brushes.Black, Generaterapport, StringCentre)
+        font.Dispose()
+        font1.Dispose()
+        font2.Dispose()
+        StringCentre.Dispose()
+        StringAGauche.Dispose()
         ' DocumentName is set only while a page is drawn. Before the first render it is still the
         ' empty value from the designer.
         PrintDocumentFichier.DocumentName = "Contoso Logiciels Bulletin De " & Fen_Saisie.RefCal.Text
