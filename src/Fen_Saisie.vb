@@ -1,5 +1,3 @@
-Imports System.Runtime.InteropServices.ComTypes
-
 Public Class Fen_Saisie
     Public RefCalValeur As String
     Public SalaireNetCalcule As Integer
