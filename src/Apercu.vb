@@ -9,7 +9,7 @@ Public Class Apercu
     ''' single page. Every value is read from the Fen_Saisie and Fen_Resultat forms at draw time, so
     ''' the slip shows what those forms hold when the page is rendered, not when this window opened.
     ''' </summary>
-    Private Sub PrintDocument1_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocumentFichier.PrintPage
+    Private Sub PrintDocumentFichier_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles PrintDocumentFichier.PrintPage
         ' Layout in page units. The upper rows have a label at x 130 and a value at x 410, each
         ' 280 wide. The lower rows have a label at x 130, 460 wide, and a value at x 590, 100
         ' wide. Both end at x 690 (410 + 280 = 690, 590 + 100 = 690), so the columns line up.

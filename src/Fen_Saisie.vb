@@ -344,7 +344,7 @@ Public Class Fen_Saisie
         End If
     End Sub
 
-    Public Sub TextBoxSalaireNet_Leave(sender As Object, e As EventArgs) Handles _
+    Public Sub TextBoxSalaireBase_Leave(sender As Object, e As EventArgs) Handles _
     TextBoxSalaireBase.Leave
         If ((IsNumeric(TextBoxSalaireBase.Text) = False Or TextBoxSalaireBase.Text = "")) Then
             MsgBox("Valeur non numérique !", vbOKOnly, "Message d'erreur")
