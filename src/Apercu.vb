@@ -32,12 +32,10 @@ Public Class Apercu
         ' exoneration rows start at y 325 to follow on directly.
         Dim Logement As Rectangle = New Rectangle(New Point(130, 275), New Size(280, 50))
         Dim Exologement As Rectangle = New Rectangle(New Point(410, 275), New Size(280, 50))
-        Dim revtotexo As Rectangle = New Rectangle(New Point(130, 345), New Size(560, 20))
-        ' revtotexo1 sits above revtotexo (y 325 against y 345). The order on the page follows the
-        ' Y values, not the names.
-        Dim revtotexo1 As Rectangle = New Rectangle(New Point(130, 325), New Size(560, 20))
+        Dim Exototale As Rectangle = New Rectangle(New Point(130, 345), New Size(560, 20))
+        Dim revtotexo As Rectangle = New Rectangle(New Point(130, 325), New Size(560, 20))
         Dim Remtotal As Rectangle = New Rectangle(New Point(130, 370), New Size(460, 20))
-        Dim Remtota2 As Rectangle = New Rectangle(New Point(590, 370), New Size(100, 20))
+        Dim Remtotal1 As Rectangle = New Rectangle(New Point(590, 370), New Size(100, 20))
         Dim Remargent As Rectangle = New Rectangle(New Point(130, 390), New Size(460, 20))
         Dim Remargent1 As Rectangle = New Rectangle(New Point(590, 390), New Size(100, 20))
         Dim Salairebrut As Rectangle = New Rectangle(New Point(130, 410), New Size(460, 20))
@@ -114,14 +112,14 @@ Public Class Apercu
         e.Graphics.DrawString("Exonération Logement :" & Fen_Resultat.TextBoxRCExoIndemLogement.Text & vbCrLf &
                               "Exonération Transport  :" & Fen_Resultat.TextBoxRCExoIndemTransport.Text & vbCrLf &
                               "Exonération Fonction   :" & Fen_Resultat.TextBoxRCExoIndemFonction.Text, font2, Brushes.Black, Exologement)
-        e.Graphics.DrawRectangle(Pens.Black, revtotexo1)
-        e.Graphics.DrawString("Revenu Totalement Exonéré :" & Fen_Resultat.TextBoxRcAutrRevTotalExo.Text, font2, Brushes.Black, revtotexo1, StringCentre)
         e.Graphics.DrawRectangle(Pens.Black, revtotexo)
-        e.Graphics.DrawString("Exonération Totale :" & Fen_Resultat.TextBoxRCExoTotale.Text, font2, Brushes.Black, revtotexo, StringCentre)
+        e.Graphics.DrawString("Revenu Totalement Exonéré :" & Fen_Resultat.TextBoxRcAutrRevTotalExo.Text, font2, Brushes.Black, revtotexo, StringCentre)
+        e.Graphics.DrawRectangle(Pens.Black, Exototale)
+        e.Graphics.DrawString("Exonération Totale :" & Fen_Resultat.TextBoxRCExoTotale.Text, font2, Brushes.Black, Exototale, StringCentre)
         e.Graphics.DrawRectangle(Pens.Black, Remtotal)
         e.Graphics.DrawString("Remunération Totale :", font2, Brushes.Black, Remtotal)
-        e.Graphics.DrawRectangle(Pens.Black, Remtota2)
-        e.Graphics.DrawString(Fen_Resultat.TextBoxRCRemunerationTotale.Text, font2, Brushes.Black, Remtota2)
+        e.Graphics.DrawRectangle(Pens.Black, Remtotal1)
+        e.Graphics.DrawString(Fen_Resultat.TextBoxRCRemunerationTotale.Text, font2, Brushes.Black, Remtotal1)
         e.Graphics.DrawRectangle(Pens.Black, Remargent)
         e.Graphics.DrawString("Remunération En Argent :", font2, Brushes.Black, Remargent)
         e.Graphics.DrawRectangle(Pens.Black, Remargent1)
