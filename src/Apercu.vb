@@ -62,13 +62,8 @@ Public Class Apercu
 
         ' NoClip lets text run past its rectangle instead of being cut off at the border.
         Dim StringCentre As New StringFormat(StringFormatFlags.NoClip)
-        ' StringAGauche copies StringCentre before any alignment is set, so it shares NoClip only.
-        ' Each format then gets its own alignment below.
-        Dim StringAGauche As New StringFormat(StringCentre)
         StringCentre.LineAlignment = StringAlignment.Near
         StringCentre.Alignment = StringAlignment.Center
-        StringAGauche.LineAlignment = StringAlignment.Center
-        StringAGauche.Alignment = StringAlignment.Far
         e.Graphics.DrawRectangle(Pens.Black, TitreBulletin)
         ' Two lines in a 40-high box. Near vertical alignment puts the title at the top and the
         ' reference under it.
@@ -168,7 +163,6 @@ Public Class Apercu
         font1.Dispose()
         font2.Dispose()
         StringCentre.Dispose()
-        StringAGauche.Dispose()
         ' DocumentName is set only while a page is drawn. Before the first render it is still the
         ' empty value from the designer.
         PrintDocumentFichier.DocumentName = "Contoso Logiciels Bulletin De " & Fen_Saisie.RefCal.Text
