@@ -178,8 +178,8 @@ Public Class Fen_Saisie
         ValeurFraisReelsExposes = TextBoxFraisReelsExposes.Text
         ' The entered amount is scaled by 1/240 and rounded to an Integer. For example, 240000
         ' gives 1000.
-        ValeurVoLogement = TextBoxVoLogement.Text * 0.004166666666666667
-        ValeurVoTransport = TextBoxVoTransport.Text * 0.004166666666666667
+        ValeurVoLogement = TextBoxVoLogement.Text * (1 / 240)
+        ValeurVoTransport = TextBoxVoTransport.Text * (1 / 240)
         ' The entered amount is scaled by 1.19. For example, 10000 gives 11900.
         ValeurDomesticite = TextBoxDomesticites.Text * 1.19
         ValeurSommeDesAvantagesEnNature = ValeurFraisReelsExposes + ValeurVoLogement + ValeurVoTransport + ValeurDomesticite
